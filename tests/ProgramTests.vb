@@ -29,4 +29,24 @@ Public Class ProgramTests
         Assert.True(mainSeen, "the main window was not shown")
     End Sub
 
+    <Fact>
+    Public Sub HelpMenuOpensReadOnlyHelpTextAgainAfterItCloses()
+        Dim main As New FenreLia.mainform()
+        main.Show()
+        Try
+            Dim helpText As String = New System.ComponentModel.ComponentResourceManager(GetType(FenreLia.HelpForm1)).GetString("RichTextBox1.Text")
+            For Each click As Integer In {1, 2}
+                main.HelpToolStripMenuItem.PerformClick()
+                Dim help As FenreLia.HelpForm1 = Application.OpenForms.OfType(Of FenreLia.HelpForm1)().Single()
+                Assert.True(help.Visible, "click " & click & " did not show the help window")
+                Assert.Equal(helpText, help.RichTextBox1.Text)
+                Assert.True(help.RichTextBox1.Lines.Length > 1)
+                Assert.True(help.RichTextBox1.ReadOnly)
+                help.Close()
+            Next
+        Finally
+            main.Close()
+        End Try
+    End Sub
+
 End Class
